@@ -67,7 +67,7 @@ Public Class frmMain
 
     End Sub
 
-    Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
+    Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click, EsciToolStripMenuItem.Click
         Me.Close()
     End Sub
 
